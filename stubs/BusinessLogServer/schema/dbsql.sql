@@ -1,0 +1,9 @@
+-- Stands in for the BusinessLog server (not part of this project): tables of the database
+-- dbsql, applied when its file is new. Dates are DATETIME stored as 'yyyy-MM-dd HH:mm:ss',
+-- check boxes INTEGER 0/1.
+
+-- FrmLogSql: SQL Server audit. The first load orders by DATA, the refresh by DATAORA.
+CREATE TABLE LOGGER (ISTANZA TEXT, ID_EVENTO TEXT, IDEVENTO TEXT, AZIONE TEXT, DB TEXT,
+    SCH TEXT, OGGETTO TEXT, CLASSE TEXT, UTENTE TEXT, PC TEXT, DATA DATETIME, DATAORA DATETIME,
+    ISTRUZIONE TEXT, MESSAGGIO TEXT, ISADMIN INTEGER, NOME_ADMIN TEXT, CODESTAMP TEXT,
+    RECORDID INTEGER);
