@@ -18,6 +18,8 @@ Public Class PipeServerFixture
         CartellaDati = Path.Combine(Path.GetTempPath(), "BusinessLogTest_" & Guid.NewGuid().ToString("N"))
         BusinessLogServer.Server.Avvia(CartellaDati)
         Globals.m_Server = "."
+        ' As Main does before the first window.
+        Globals.m_LinguaAttiva = Globals.LinguaAttiva
     End Sub
 
     Public Function EseguiSql(database As String, sql As String) As DataTable
