@@ -28,6 +28,7 @@ Public Class ConfigManager
             xmldoc.AppendChild(xmldoc.CreateElement(ConfigSectionName))
             xmldoc.Save(m_FileName)
         Else
+            If m_Cripta = True Then DeCriptaFile(m_FileName)
             xmldoc.Load(m_FileName)
         End If
         If m_Cripta = True Then
@@ -40,7 +41,7 @@ Public Class ConfigManager
         If m_Cripta = True Then DeCriptaFile(m_FileName)
         Dim Conf As XmlElement = TrovaNodo(ConfigSectionName, xmldoc)
         Dim key As XmlElement = TrovaNodo(Chiave, Conf)
-        If (key IsNot Nothing) Then Valore = key.Attributes.Item(ValueAttributeName).Value
+        If (key IsNot Nothing) Then Valore = key.Attributes(ValueAttributeName).Value
         If m_Cripta = True Then CriptaFile(m_FileName)
         Return Valore
     End Function
@@ -53,7 +54,7 @@ Public Class ConfigManager
             key.SetAttribute(ValueAttributeName, Valore)
             cnf.AppendChild(key)
         Else
-            key.Attributes.Item(ValueAttributeName).Value = Valore
+            key.Attributes(ValueAttributeName).Value = Valore
         End If
         ' Creiamo un backup file
         If (m_CreaBackup = True) Then CreaBackup()

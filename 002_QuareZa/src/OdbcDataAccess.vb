@@ -188,21 +188,21 @@ Public Class OdbcDataAccess
                 myDataAdapter.UpdateCommand = compBuilder.GetUpdateCommand()
             Else
                 ' Custom text is used exactly as given. No parameters are added to it here.
-                myDataAdapter.UpdateCommand = New OdbcCommand(UpdateSQL, conn)
+                myDataAdapter.UpdateCommand = New OdbcCommand(UpdateSQL, conn, myCommand.Transaction)
             End If
 
             'Insert
             If InsertSQL.Trim().Length = 0 Then
                 myDataAdapter.InsertCommand = compBuilder.GetInsertCommand()
             Else
-                myDataAdapter.InsertCommand = New OdbcCommand(InsertSQL, conn)
+                myDataAdapter.InsertCommand = New OdbcCommand(InsertSQL, conn, myCommand.Transaction)
             End If
 
             'Delete
             If DeleteSQL.Trim().Length = 0 Then
                 myDataAdapter.DeleteCommand = compBuilder.GetDeleteCommand()
             Else
-                myDataAdapter.DeleteCommand = New OdbcCommand(DeleteSQL, conn)
+                myDataAdapter.DeleteCommand = New OdbcCommand(DeleteSQL, conn, myCommand.Transaction)
             End If
 
             If conn.State = ConnectionState.Closed Then
