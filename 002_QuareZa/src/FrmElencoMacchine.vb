@@ -170,6 +170,9 @@ Public Class FrmElencoMacchine
     ''' </summary>
     Private Sub FrmElencoMacchine_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BarMan.LargeIcons = True
+        If Not Directory.Exists(Application.StartupPath & "\Layout") Then
+            Directory.CreateDirectory(Application.StartupPath & "\Layout")
+        End If
         ' Restore the layout.
         If File.Exists(Application.StartupPath & "\Layout\VistaMacchine.xml") Then
             GV.RestoreLayoutFromXml(Application.StartupPath & "\Layout\VistaMacchine.xml")

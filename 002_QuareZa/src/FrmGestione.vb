@@ -114,7 +114,7 @@ Public Class FrmGestione
     ''' <summary>
     ''' Shows the active child's icon in its tab header, scaled to 16x16.
     ''' </summary>
-    Private Sub Xmdi_SelectedPageChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Xmdi_SelectedPageChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xmdi.SelectedPageChanged
         Dim curProcess As XtraMdiTabPage = Xmdi.SelectedPage
         If curProcess IsNot Nothing Then
             If curProcess.MdiChild.Icon IsNot Nothing Then

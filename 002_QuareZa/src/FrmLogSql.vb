@@ -168,9 +168,9 @@ Public Class FrmLogSql
             Dim SQL As String
 
             If m_StringaSelezione = "*" Then
-                SQL = "SELECT * FROM LOGGER ORDER BY DATAORA DESC"
+                SQL = "SELECT * FROM LOGGER ORDER BY DATA DESC"
             Else
-                SQL = "SELECT * FROM LOGGER WHERE PC IN (" & m_StringaSelezione & ") ORDER BY DATAORA DESC"
+                SQL = "SELECT * FROM LOGGER WHERE PC IN (" & m_StringaSelezione & ") ORDER BY DATA DESC"
             End If
 
             Dim pipeClient As New ClientPipe()

@@ -106,6 +106,7 @@ Public Class FrmSoc
 
         ' Associa l'evento CustomColumnDisplayText
         AddHandler GV.CustomColumnDisplayText, AddressOf GridView1_CustomColumnDisplayText
+        AddHandler GV.CalcPreviewText, AddressOf GridView1_CalcPreviewText
     End Sub
 
 
@@ -145,7 +146,7 @@ Public Class FrmSoc
 
         If xSFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
             GV.ExportToXlsx(xSFD.FileName)
-            Process.Start(xSFD.FileName, GV.Columns.Count)
+            Process.Start(xSFD.FileName)
         End If
     End Sub
 
@@ -204,6 +205,29 @@ Public Class FrmSoc
             MessageBox.Show(ex.Message)
             ScriviLogEx(Me.Name & " BW_DoWork " & ex.Message)
         End Try
+    End Sub
+
+    Private Sub BarRefresh_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarRefresh.ItemClick
+        BarCaricamento.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        If Not BW.IsBusy Then
+            BW.RunWorkerAsync()
+        End If
+    End Sub
+
+    Private Sub BW_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BW.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(Blog.Localizer.Traduzioni.Traduci("work.erroredati", m_LinguaAttiva), "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf Not e.Cancelled Then
+            GC.DataSource = CType(e.Result, DataTable)
+        End If
+        BarCaricamento.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+    End Sub
+
+    Private Sub BarApriFiltro_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarApriFiltro.ItemClick
+        Dim f As New ElencoFiltri(Text)
+        If f.ShowDialog() = DialogResult.OK Then
+            GV.ActiveFilterString = f.Filtro
+        End If
     End Sub
 
     Private Sub BarLegenda_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLegenda.ItemClick
