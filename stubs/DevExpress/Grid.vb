@@ -127,7 +127,7 @@ Namespace DevExpress.XtraGrid
                 Dim old As GridView = TryCast(m_mainView, GridView)
                 m_mainView = value
                 old?.Detach()
-                If value IsNot Nothing Then value.GridControl = Me
+                If value IsNot Nothing Then value.Attach(Me)
             End Set
         End Property
 
@@ -179,12 +179,20 @@ Namespace DevExpress.XtraGrid.Views.Base
             Set(value As GridControl)
                 If m_grid Is value Then Return
                 m_grid = value
-                If value IsNot Nothing Then
+                If value Is Nothing Then Return
+                ' A grid shows its MainView only; a view joins one with none as its MainView.
+                If value.MainView Is Nothing Then
                     value.MainView = Me
+                ElseIf value.MainView Is Me Then
                     OnAttached()
                 End If
             End Set
         End Property
+
+        Friend Sub Attach(grid As GridControl)
+            m_grid = grid
+            OnAttached()
+        End Sub
 
         Protected Overridable Sub OnAttached()
         End Sub
@@ -394,7 +402,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private ReadOnly Property GridOf As DataGridView
             Get
-                Return GridControl?.Grid
+                If GridControl Is Nothing OrElse GridControl.MainView IsNot Me Then Return Nothing
+                Return GridControl.Grid
             End Get
         End Property
 
@@ -546,8 +555,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>Shows the visible columns in VisibleIndex order (renumbered 0..n-1) and the current rows.</summary>
         Friend Sub RefreshColumns()
-            If m_init > 0 OrElse GridControl Is Nothing Then Return
             Dim dgv As DataGridView = GridOf
+            If m_init > 0 OrElse dgv Is Nothing Then Return
             HookGrid(dgv)
             Dim focused As Integer = FocusedRowHandle
             m_building = True
