@@ -69,10 +69,14 @@ Public NotInheritable Class Interfaccia
 
     ''' <summary>The first window of type T that opens from now on is handed to the action.</summary>
     Public Shared Sub Quando(Of T As Form)(azione As Action(Of T))
+        Quando(GetType(T), Sub(f) azione(DirectCast(f, T)))
+    End Sub
+
+    Public Shared Sub Quando(tipo As Type, azione As Action(Of Form))
         SyncLock gestori
             gestori.Add(Function(f As Form)
-                            If Not TypeOf f Is T OrElse Not f.Visible Then Return False
-                            azione(DirectCast(f, T))
+                            If Not tipo.IsInstanceOfType(f) OrElse Not f.Visible Then Return False
+                            azione(f)
                             Return True
                         End Function)
         End SyncLock
