@@ -402,31 +402,7 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class LinksInfo
-        Inherits Collection(Of LinkPersistInfo)
-
-        Friend Changed As Action
-
-        Public Sub AddRange(links As LinkPersistInfo())
-            For Each l As LinkPersistInfo In links
-                Items.Add(l)
-            Next
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As LinkPersistInfo)
-            MyBase.InsertItem(index, item)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Changed?.Invoke()
-        End Sub
+        Inherits Utils.NotifyingCollection(Of LinkPersistInfo)
     End Class
 
     Public Class BarItemCollection

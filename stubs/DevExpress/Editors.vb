@@ -637,31 +637,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class EditorButtonCollection
-        Inherits Collection(Of EditorButton)
-
-        Friend Changed As Action
-
-        Public Sub AddRange(buttons As EditorButton())
-            For Each b As EditorButton In buttons
-                Items.Add(b)
-            Next
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As EditorButton)
-            MyBase.InsertItem(index, item)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Changed?.Invoke()
-        End Sub
+        Inherits Utils.NotifyingCollection(Of EditorButton)
     End Class
 
     Public Class ButtonPressedEventArgs

@@ -15,35 +15,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property StatusBar As RibbonStatusBar
     End Class
 
-    ''' <summary>A collection that calls Changed after each change.</summary>
-    Public Class NotifyingCollection(Of T)
-        Inherits Collection(Of T)
-
-        Friend Changed As Action
-
-        Public Sub AddRange(items As T())
-            For Each i As T In items
-                Me.Items.Add(i)
-            Next
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As T)
-            MyBase.InsertItem(index, item)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Changed?.Invoke()
-        End Sub
-    End Class
-
     Public Class RibbonPageGroup
         Inherits Component
 
@@ -55,7 +26,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Property Name As String = ""
         Public Property Text As String = ""
-        Public ReadOnly Property ItemLinks As New NotifyingCollection(Of BarItem)()
+        Public ReadOnly Property ItemLinks As New Utils.NotifyingCollection(Of BarItem)()
     End Class
 
     Public Class RibbonPage
@@ -74,7 +45,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Property Name As String = ""
         Public Property Text As String = ""
-        Public ReadOnly Property Groups As New NotifyingCollection(Of RibbonPageGroup)()
+        Public ReadOnly Property Groups As New Utils.NotifyingCollection(Of RibbonPageGroup)()
     End Class
 
     ''' <summary>
@@ -102,7 +73,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public ReadOnly Property Items As New BarItemCollection()
         Public ReadOnly Property ExpandCollapseItem As New BarButtonItem()
-        Public ReadOnly Property Pages As New NotifyingCollection(Of RibbonPage)()
+        Public ReadOnly Property Pages As New Utils.NotifyingCollection(Of RibbonPage)()
         Public Property StatusBar As RibbonStatusBar
         Public Property MaxItemId As Integer
 
@@ -150,7 +121,7 @@ Namespace DevExpress.XtraBars.Ribbon
                                 End Sub
         End Sub
 
-        Public ReadOnly Property ItemLinks As New NotifyingCollection(Of BarItem)()
+        Public ReadOnly Property ItemLinks As New Utils.NotifyingCollection(Of BarItem)()
         Public Property Ribbon As RibbonControl
     End Class
 

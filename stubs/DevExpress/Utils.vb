@@ -1,12 +1,42 @@
 ' Stands in for DevExpress WinForms controls: DevExpress.Utils (+ .Svg), DevExpress.LookAndFeel and DevExpress.Data,
 ' written from what the BusinessLog Viewer calls, on top of System.Windows.Forms.
 Option Strict Off
+Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Globalization
 Imports System.Windows.Forms
 
 Namespace DevExpress.Utils
+
+    ''' <summary>A collection that calls Changed after each change.</summary>
+    Public Class NotifyingCollection(Of T)
+        Inherits Collection(Of T)
+
+        Friend Changed As Action
+
+        Public Sub AddRange(items As T())
+            For Each i As T In items
+                Me.Items.Add(i)
+            Next
+            Changed?.Invoke()
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            Changed?.Invoke()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            Changed?.Invoke()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            Changed?.Invoke()
+        End Sub
+    End Class
 
     Public Enum DefaultBoolean
         [True] = 0

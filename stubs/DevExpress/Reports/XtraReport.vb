@@ -64,7 +64,6 @@ Namespace DevExpress.XtraReports.UI
 
         Public Property Name As String = "XtraReport"
         Public ReadOnly Property Parameters As New ParameterCollection()
-        Public Property DocumentCreated As Boolean
 
         Public Sub New()
         End Sub
@@ -100,8 +99,8 @@ Namespace DevExpress.XtraReports.UI
             Return report
         End Function
 
+        ' Nothing to lay out: the preview lists the name and the parameters.
         Public Sub CreateDocument()
-            DocumentCreated = True
         End Sub
     End Class
 
