@@ -9,7 +9,7 @@ dotnet build BusinessLog.slnx -v q -nologo
 # Ctrl+C (or the end of this script) stops the server, the viewer and Xvfb.
 trap 'kill 0' EXIT
 if [ -z "${DISPLAY:-}" ]; then
-    Xvfb :77 -screen 0 1400x900x24 >/dev/null 2>&1 &
+    Xvfb :77 -screen 0 1920x1080x24 >/dev/null 2>&1 &
     export DISPLAY=:77
     sleep 1
 fi
