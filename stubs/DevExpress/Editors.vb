@@ -50,7 +50,7 @@ Namespace DevExpress.XtraEditors
         Percent
     End Enum
 
-    ' ---- Conditional formatting: kept, not drawn ----
+    ' ---- Conditional formatting: the grid draws value and expression rules; icon sets are kept, not drawn ----
 
     Public MustInherit Class FormatConditionRuleBase
     End Class

@@ -1,6 +1,7 @@
 ' Stands in for DevExpress WinForms controls: DevExpress.XtraGrid (+ .Views.Base, .Views.Grid, .Columns),
 ' written from what the BusinessLog Viewer calls, on top of System.Windows.Forms: the grid is a read-only
 ' DataGridView in virtual mode showing a DataView (filter and sort) of the DataTable given as DataSource.
+' Value and expression format rules are drawn on the cells; icon-set rules are kept, not drawn.
 Option Strict Off
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
@@ -54,7 +55,7 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
-    ''' <summary>Conditional formatting of a view: kept, not drawn.</summary>
+    ''' <summary>Conditional formatting of a view, drawn by GridView when its rule is a value or an expression rule.</summary>
     Public Class GridFormatRule
         Public Property Name As String = ""
         Public Property Description As String
@@ -365,6 +366,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private m_building As Boolean
         Private m_hooked As DataGridView
         Private m_previewField As String = ""
+        ' The rows each expression rule holds for, worked out once for the rows shown.
+        Private ReadOnly m_ruleRows As New Dictionary(Of GridFormatRule, HashSet(Of DataRow))()
 
         Public Event CustomColumnDisplayText As CustomColumnDisplayTextEventHandler
         Public Event CalcPreviewText As CalcPreviewTextEventHandler
@@ -512,6 +515,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>Rebuilds the DataView (filter, sort) over the data source and the grid's rows.</summary>
         Friend Sub RefreshData()
             If m_init > 0 OrElse GridControl Is Nothing Then Return
+            m_ruleRows.Clear()
             Dim table As DataTable = GridControl.SourceTable
             If table Is Nothing Then
                 m_view = Nothing
@@ -630,6 +634,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub Detach()
             If m_hooked Is Nothing Then Return
             RemoveHandler m_hooked.CellValueNeeded, AddressOf OnCellValueNeeded
+            RemoveHandler m_hooked.CellFormatting, AddressOf OnCellFormatting
             RemoveHandler m_hooked.ColumnHeaderMouseClick, AddressOf OnHeaderClick
             RemoveHandler m_hooked.ColumnWidthChanged, AddressOf OnColumnWidthChanged
             RemoveHandler m_hooked.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
@@ -641,6 +646,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Detach()
             m_hooked = dgv
             AddHandler dgv.CellValueNeeded, AddressOf OnCellValueNeeded
+            AddHandler dgv.CellFormatting, AddressOf OnCellFormatting
             AddHandler dgv.ColumnHeaderMouseClick, AddressOf OnHeaderClick
             AddHandler dgv.ColumnWidthChanged, AddressOf OnColumnWidthChanged
             AddHandler dgv.ColumnDisplayIndexChanged, AddressOf OnColumnDisplayIndexChanged
@@ -697,6 +703,73 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 TryCast(dc.Tag, GridColumn)?.SetVisibleIndex(dc.DisplayIndex)
             Next
         End Sub
+
+        ' ---------------- conditional formatting ----------------
+
+        ''' <summary>
+        ''' Each format rule that holds for the row sets the appearance it uses on the whole row (ApplyToRow),
+        ''' or else on the cell of ColumnApplyTo, or of Column; where two set the same, the later rule wins.
+        ''' </summary>
+        Private Sub OnCellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            If FormatRules.Count = 0 OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex > m_shown.Count Then Return
+            Dim row As DataRow = GetRow(e.RowIndex)
+            If row Is Nothing Then Return
+            Dim column As GridColumn = If(e.ColumnIndex < m_shown.Count, m_shown(e.ColumnIndex), Nothing)
+            For Each rule As GridFormatRule In FormatRules
+                Dim look As FormatConditionRuleAppearanceBase = TryCast(rule.Rule, FormatConditionRuleAppearanceBase)
+                If look Is Nothing Then Continue For
+                If Not rule.ApplyToRow AndAlso (column Is Nothing OrElse If(rule.ColumnApplyTo, rule.Column) IsNot column) Then Continue For
+                If Not RuleHolds(rule, row) Then Continue For
+                With look.Appearance
+                    If .Options.UseForeColor Then e.CellStyle.ForeColor = .ForeColor
+                    If .Options.UseBackColor Then e.CellStyle.BackColor = .BackColor
+                    If .Options.UseFont AndAlso .Font IsNot Nothing Then e.CellStyle.Font = .Font
+                End With
+            Next
+        End Sub
+
+        ''' <summary>A value rule compares the value of its Column with Value1; an expression goes through the criteria translation.</summary>
+        Private Function RuleHolds(rule As GridFormatRule, row As DataRow) As Boolean
+            Dim valueRule As FormatConditionRuleValue = TryCast(rule.Rule, FormatConditionRuleValue)
+            If valueRule IsNot Nothing AndAlso valueRule.Condition <> FormatCondition.Expression Then
+                Return ValueHolds(valueRule, row, rule.Column)
+            End If
+            Dim expression As String = If(valueRule IsNot Nothing, valueRule.Expression, DirectCast(rule.Rule, FormatConditionRuleExpression).Expression)
+            Dim rows As HashSet(Of DataRow) = Nothing
+            If Not m_ruleRows.TryGetValue(rule, rows) Then
+                rows = New HashSet(Of DataRow)()
+                Try
+                    For Each v As DataRowView In New DataView(row.Table, DevExpress.Export.CriteriaFilter.ToRowFilter(expression), "", DataViewRowState.CurrentRows)
+                        rows.Add(v.Row)
+                    Next
+                Catch ex As Exception
+                    Console.Error.WriteLine("GridView " & Name & ": format rule """ & rule.Name & """ not applied: " & ex.Message)
+                End Try
+                m_ruleRows(rule) = rows
+            End If
+            Return rows.Contains(row)
+        End Function
+
+        ''' <summary>Value1 is converted to the column's type first (a check box's True against a 0/1 number).</summary>
+        Private Shared Function ValueHolds(valueRule As FormatConditionRuleValue, row As DataRow, column As GridColumn) As Boolean
+            If column Is Nothing OrElse valueRule.Value1 Is Nothing OrElse Not row.Table.Columns.Contains(column.FieldName) Then Return False
+            Dim cell As Object = row(column.FieldName)
+            If cell Is DBNull.Value Then Return False
+            Dim value1 As Object
+            Try
+                value1 = Convert.ChangeType(valueRule.Value1, row.Table.Columns(column.FieldName).DataType, CultureInfo.InvariantCulture)
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+                Return False
+            End Try
+            Dim order As Integer = Comparer.Default.Compare(cell, value1)
+            Select Case valueRule.Condition
+                Case FormatCondition.Equal : Return order = 0
+                Case FormatCondition.Greater : Return order > 0
+                Case FormatCondition.GreaterOrEqual : Return order >= 0
+                Case FormatCondition.LessOrEqual : Return order <= 0
+                Case Else : Return False
+            End Select
+        End Function
 
         ' ---------------- focus and selection ----------------
 

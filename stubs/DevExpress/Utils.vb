@@ -113,7 +113,7 @@ Namespace DevExpress.Utils
         Public Property WordWrap As WordWrap
     End Class
 
-    ''' <summary>Look-only settings: kept, not drawn.</summary>
+    ''' <summary>Look-only settings: kept, not drawn, but for a grid format rule's ForeColor, BackColor and Font.</summary>
     Public Class AppearanceObject
         Public Property Font As Font
         Public Property ForeColor As Color
