@@ -12,6 +12,7 @@ Public Class ClientPipe
     Public dt As DataTable = Nothing
 
     Public Sub SendRequest(database As String, query As String, ParamArray parameters As VistaDBParameter())
+        dt = Nothing
         Try
             Using pipeClient As New NamedPipeClientStream(m_Server, "BusinessLogPipe", PipeDirection.InOut)
                 pipeClient.Connect()
