@@ -212,7 +212,6 @@ Public Class FrmElencoFails
                 GC.DataSource = CType(e.Result, DataTable)
                 If numriga >= 0 AndAlso numriga < GV.RowCount Then
                     GV.FocusedRowHandle = numriga
-                    GV.FocusedRowHandle = -1
                 End If
             Catch ex As Exception
                 Globals.ScriviLogEx("BW_RunWorkerCompleted:  " & ex.Message)
