@@ -454,6 +454,7 @@ Partial Class FrmElencoLog
         FormatConditionRuleValue15.Value1 = "1073760278"
         GridFormatRule15.Rule = FormatConditionRuleValue15
         GridFormatRule16.ApplyToRow = True
+        GridFormatRule16.Column = Me.colID
         GridFormatRule16.Description = Nothing
         GridFormatRule16.Name = "3221243928"
         FormatConditionRuleValue16.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
