@@ -224,9 +224,9 @@ Public Class FrmElencoLog
 
                 'ripristino riga attiva
                 If idRiga >= 0 AndAlso idRiga < GV.RowCount Then
-                    GV.FocusedRowHandle = idRiga
                     'seconda pezza 
                     GV.FocusedRowHandle = -1
+                    GV.FocusedRowHandle = idRiga
                 End If
 
             Catch ex As Exception
