@@ -271,6 +271,7 @@ Public Class FrmElencoMacchine
             ' Trailing spaces are removed from NOME before the details window receives it.
             Dim fInfo As New FrmInfoExtra(RigaSelezionata()("NOME").ToString.TrimEnd)
             fInfo.ShowDialog()
+            fInfo.Dispose()
         End If
 
     End Sub
@@ -281,6 +282,7 @@ Public Class FrmElencoMacchine
             ' The same trimmed NOME is passed to the software inventory window.
             Dim fInfo As New FrmInventarioSoftware(RigaSelezionata()("NOME").ToString.TrimEnd)
             fInfo.ShowDialog()
+            fInfo.Dispose()
         End If
 
     End Sub
@@ -288,5 +290,6 @@ Public Class FrmElencoMacchine
     Private Sub BarLegenda_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarLegenda.ItemClick
         Dim f As New LegendaMacchine
         f.ShowDialog()
+        f.Dispose()
     End Sub
 End Class
