@@ -118,9 +118,9 @@ Public Class FrmGestione
         Dim curProcess As XtraMdiTabPage = Xmdi.SelectedPage
         If curProcess IsNot Nothing Then
             If curProcess.MdiChild.Icon IsNot Nothing Then
-                ' ResizeImage disposes the image it receives, so it is handed a clone owned by
+                ' ResizeImage disposes the image it receives, so it is handed a new bitmap owned by
                 ' this method and not the form's icon.
-                Dim imgB As Image = DirectCast(curProcess.MdiChild.Icon.ToBitmap().Clone(), Image)
+                Dim imgB As Image = curProcess.MdiChild.Icon.ToBitmap()
                 Dim imgC As Image = ResizeImage(imgB, 16, 16)
                 curProcess.Image = imgC
             End If
@@ -142,6 +142,7 @@ Public Class FrmGestione
         g.DrawImage(Img, 0, 0, width, height)
 
         ' Deallocate the graphic object
+        g.Dispose()
         Img.Dispose()
 
         ' Return the image. 
@@ -280,6 +281,7 @@ Public Class FrmGestione
         ' and blocks the console while it is open.
         Dim Impostazioni As New FrmConfig
         Impostazioni.ShowDialog()
+        Impostazioni.Dispose()
     End Sub
 
     Private Sub BarMacchine_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarMacchine.ItemClick
