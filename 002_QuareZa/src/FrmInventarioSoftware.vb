@@ -6,9 +6,9 @@ Public Class FrmInventarioSoftware
     ''' </summary>
     ''' <param name="macchina">Nome macchina da visualizzare</param>
     Sub New(macchina As String)
-        ' Stays empty if anything before the assignment below throws, and Carica then loads every
-        ' PC the selection allows instead of the requested one.
-        m_Macchina = String.Empty
+        ' Set before the captions and bars are configured, so Carica loads only the requested PC
+        ' even when that setup throws.
+        m_Macchina = macchina
         InitializeComponent()
 
         Try
@@ -32,8 +32,6 @@ Public Class FrmInventarioSoftware
             BarEsci.Hint = Blog.Localizer.Traduzioni.Traduci("inventariosoftware.baresci.hint", m_LinguaAttiva)
             BarEsporta.Hint = Blog.Localizer.Traduzioni.Traduci("inventariosoftware.baresporta.hint", m_LinguaAttiva)
             BarRefresh.Hint = Blog.Localizer.Traduzioni.Traduci("inventariosoftware.barrefresh.hint", m_LinguaAttiva)
-
-            m_Macchina = macchina
 
             Me.Text = Blog.Localizer.Traduzioni.Traduci("gestione.barsoftware", m_LinguaAttiva)
             BarMan.LargeIcons = True
