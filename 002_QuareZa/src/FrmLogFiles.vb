@@ -294,7 +294,6 @@ Public Class FrmLogFiles
                 If oIndex >= 0 AndAlso oIndex < GV.RowCount Then
 
                     GV.FocusedRowHandle = oIndex
-                    GV.FocusedRowHandle = -1
 
                 End If
 
