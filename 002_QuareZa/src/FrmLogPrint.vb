@@ -317,7 +317,6 @@ Public Class FrmLogPrint
                 'Poi riseleziona
                 If rigacorrente >= 0 AndAlso rigacorrente < GV.RowCount Then
                     GV.FocusedRowHandle = rigacorrente
-                    GV.FocusedRowHandle = -1
                 End If
 
             Catch ex As Exception
