@@ -183,8 +183,8 @@ Public Class FrmLogSql
                 MessageBox.Show(Traduzioni.Traduci("viewer.pipe.error", m_LinguaAttiva))
             End If
         Catch ex As Exception
-            Windows.Forms.MessageBox.Show(ex.Message)
             ScriviLogEx(Me.Name & " BW_DoWork " & ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -198,7 +198,6 @@ Public Class FrmLogSql
                 GC.DataSource = CType(e.Result, DataTable)
                 If FocusedHandle >= 0 AndAlso FocusedHandle < Me.GV.RowCount Then
                     GV.FocusedRowHandle = FocusedHandle
-                    GV.FocusedRowHandle = -1
                 End If
             Catch ex As Exception
                 ScriviLogEx("BW_RunWorkerCompleted:  " & ex.Message)
