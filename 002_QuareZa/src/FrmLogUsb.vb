@@ -195,10 +195,9 @@ Public Class FrmLogUsb
             Try
                 'save view
                 Dim rowIndex As Integer = GV.FocusedRowHandle
-                GC.DataSource = CType(e.Result, DataTable)
+                If e.Result IsNot Nothing Then GC.DataSource = CType(e.Result, DataTable)
                 If rowIndex >= 0 AndAlso rowIndex < GV.RowCount Then
                     GV.FocusedRowHandle = rowIndex
-                    GV.FocusedRowHandle = -1
                 End If
             Catch ex As Exception
                 ScriviLogEx("BW_RunWorkerCompleted:  " & ex.Message)
