@@ -588,7 +588,7 @@ Partial Class FrmTracking
     'colTARGET_ACCOUNT
     '
     Me.colTARGET_ACCOUNT.Caption = "Account Target"
-    Me.colTARGET_ACCOUNT.FieldName = "TARGET_DOMINIO"
+    Me.colTARGET_ACCOUNT.FieldName = "TARGET_ACCOUNT"
     Me.colTARGET_ACCOUNT.Name = "colTARGET_ACCOUNT"
     Me.colTARGET_ACCOUNT.OptionsColumn.AllowEdit = False
     Me.colTARGET_ACCOUNT.OptionsColumn.ReadOnly = True
