@@ -170,11 +170,11 @@ Public Class FrmTracking
             If p.dt IsNot Nothing Then
                 e.Result = p.dt
             Else
-                MessageBox.Show(Traduzioni.Traduci("viewer.pipe.error", m_LinguaAttiva))
+                Throw New Exception(Traduzioni.Traduci("viewer.pipe.error", m_LinguaAttiva))
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
             ScriviLogEx(Me.Name & " BW_DoWork " & ex.Message)
+            Throw
         End Try
 
 
