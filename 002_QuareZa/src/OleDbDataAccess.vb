@@ -40,8 +40,9 @@ Public Class OleDbDataAccess
             Return m_sConn
         End Get
         Set(ByVal value As String)
-            ' Only stores the text. It never changes conn.ConnectionString after construction.
+            ' Stores the text and applies it to conn.ConnectionString.
             m_sConn = value
+            conn.ConnectionString = value
         End Set
     End Property
 
@@ -169,21 +170,21 @@ Public Class OleDbDataAccess
             If UpdateSQL.Trim().Length = 0 Then
                 myDataAdapter.UpdateCommand = compBuilder.GetUpdateCommand
             Else
-                myDataAdapter.UpdateCommand = New OleDbCommand(UpdateSQL, conn)
+                myDataAdapter.UpdateCommand = New OleDbCommand(UpdateSQL, conn, myCommand.Transaction)
             End If
 
             'Insert
             If InsertSQL.Trim.Length = 0 Then
                 myDataAdapter.InsertCommand = compBuilder.GetInsertCommand
             Else
-                myDataAdapter.InsertCommand = New OleDbCommand(InsertSQL, conn)
+                myDataAdapter.InsertCommand = New OleDbCommand(InsertSQL, conn, myCommand.Transaction)
             End If
 
             'Delete
             If DeleteSQL.Trim.Length = 0 Then
                 myDataAdapter.DeleteCommand = compBuilder.GetDeleteCommand
             Else
-                myDataAdapter.DeleteCommand = New OleDbCommand(DeleteSQL, conn)
+                myDataAdapter.DeleteCommand = New OleDbCommand(DeleteSQL, conn, myCommand.Transaction)
             End If
 
             If conn.State = ConnectionState.Closed Then
