@@ -67,9 +67,8 @@ Public Class TranslateManager
         Dim nd As XmlElement = TrovaNodo(Chiave, ndInfo)
 
         If nd IsNot Nothing Then
-            ' A key with no attribute for lang throws NullReferenceException. A missing key
-            ' returns an empty string.
-            Valore = nd.Attributes(lang).Value
+            ' A key with no attribute for lang, or a missing key, returns an empty string.
+            Valore = nd.GetAttribute(lang)
         End If
 
         Return Valore
