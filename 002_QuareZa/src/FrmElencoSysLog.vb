@@ -207,7 +207,6 @@ Partial Public Class FrmElencoSysLog
 
                 If (rowFocused >= 0) AndAlso (rowFocused < Me.GV.RowCount) Then
                     GV.FocusedRowHandle = rowFocused
-                    GV.FocusedRowHandle = -1
                 End If
             Catch ex As Exception
                 ScriviLogEx("BW_RunWorkerCompleted:  " & ex.Message)
