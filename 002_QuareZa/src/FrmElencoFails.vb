@@ -188,7 +188,7 @@ Public Class FrmElencoFails
 
             If Not c.dt Is Nothing Then
                 ' When no table comes back, e.Result stays Nothing, and the completion handler
-                ' then binds Nothing and empties the grid.
+                ' then keeps the rows already shown.
                 e.Result = c.dt
             Else
 
@@ -209,7 +209,7 @@ Public Class FrmElencoFails
                 ' The focused row is read before rebinding, because assigning DataSource moves
                 ' focus. It is reused only if it still falls inside the new row count.
                 Dim numriga As Integer = GV.FocusedRowHandle
-                GC.DataSource = CType(e.Result, DataTable)
+                If e.Result IsNot Nothing Then GC.DataSource = CType(e.Result, DataTable)
                 If numriga >= 0 AndAlso numriga < GV.RowCount Then
                     GV.FocusedRowHandle = numriga
                 End If

@@ -194,7 +194,7 @@ Public Class FrmElencoLog
 
             If p.dt IsNot Nothing Then
                 ' When the pipe returns no table, e.Result stays Nothing. The completion handler
-                ' then binds Nothing and the grid empties.
+                ' then keeps the rows already shown.
                 e.Result = p.dt
             Else
                 MessageBox.Show(Traduzioni.Traduci("viewer.pipe.error", m_LinguaAttiva))
@@ -220,7 +220,7 @@ Public Class FrmElencoLog
                 ' resets focus. The bounds check covers a result with fewer rows than before.
                 Dim idRiga As Integer = GV.FocusedRowHandle
                 ' The full result replaces the 1000-row preview set by CaricaPipe.
-                GC.DataSource = CType(e.Result, DataTable)
+                If e.Result IsNot Nothing Then GC.DataSource = CType(e.Result, DataTable)
 
                 'ripristino riga attiva
                 If idRiga >= 0 AndAlso idRiga < GV.RowCount Then

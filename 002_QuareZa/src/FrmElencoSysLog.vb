@@ -203,7 +203,7 @@ Partial Public Class FrmElencoSysLog
             Try
                 Dim rowFocused As Integer
                 rowFocused = GV.FocusedRowHandle
-                GC.DataSource = CType(e.Result, DataTable)
+                If e.Result IsNot Nothing Then GC.DataSource = CType(e.Result, DataTable)
 
                 If (rowFocused >= 0) AndAlso (rowFocused < Me.GV.RowCount) Then
                     GV.FocusedRowHandle = rowFocused

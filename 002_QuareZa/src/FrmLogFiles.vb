@@ -287,8 +287,8 @@ Public Class FrmLogFiles
             Try
                 'Se il grid ha già scelto una riga devo mantenerla attiva
                 Dim oIndex = GV.FocusedRowHandle
-                ' When the pipe returned no table, e.Result is Nothing and this empties the grid.
-                GC.DataSource = CType(e.Result, DataTable)
+                ' When the pipe returned no table, e.Result is Nothing and the rows shown stay.
+                If e.Result IsNot Nothing Then GC.DataSource = CType(e.Result, DataTable)
                 ' The old handle is reapplied only while it still fits the reloaded rows. Negative
                 ' handles, meaning no focused row or a group row, are skipped.
                 If oIndex >= 0 AndAlso oIndex < GV.RowCount Then

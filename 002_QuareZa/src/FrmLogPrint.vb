@@ -266,7 +266,7 @@ Public Class FrmLogPrint
 
     ''' <summary>
     ''' This runs on the worker thread. When the pipe returns no table, e.Result stays Nothing and
-    ''' the completed handler binds Nothing, which empties the grid. Exceptions are caught here, so
+    ''' the completed handler keeps the rows already shown. Exceptions are caught here, so
     ''' they reach the user as a message box rather than through e.Error.
     ''' </summary>
     Private Sub BW_DoWork(ByVal sender As System.Object, ByVal e As DoWorkEventArgs) Handles BW.DoWork
@@ -312,7 +312,7 @@ Public Class FrmLogPrint
                 Dim rigacorrente = GV.FocusedRowHandle
 
                 'Prima carica
-                GC.DataSource = CType(e.Result, DataTable)
+                If e.Result IsNot Nothing Then GC.DataSource = CType(e.Result, DataTable)
 
                 'Poi riseleziona
                 If rigacorrente >= 0 AndAlso rigacorrente < GV.RowCount Then

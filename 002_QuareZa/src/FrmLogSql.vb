@@ -195,7 +195,7 @@ Public Class FrmLogSql
         ElseIf Not e.Cancelled
             Try
                 Dim FocusedHandle As Integer = Me.GV.FocusedRowHandle
-                GC.DataSource = CType(e.Result, DataTable)
+                If e.Result IsNot Nothing Then GC.DataSource = CType(e.Result, DataTable)
                 If FocusedHandle >= 0 AndAlso FocusedHandle < Me.GV.RowCount Then
                     GV.FocusedRowHandle = FocusedHandle
                 End If

@@ -217,7 +217,7 @@ Public Class FrmSoc
     Private Sub BW_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BW.RunWorkerCompleted
         If e.Error IsNot Nothing Then
             MessageBox.Show(Blog.Localizer.Traduzioni.Traduci("work.erroredati", m_LinguaAttiva), "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        ElseIf Not e.Cancelled Then
+        ElseIf Not e.Cancelled AndAlso e.Result IsNot Nothing Then
             GC.DataSource = CType(e.Result, DataTable)
         End If
         BarCaricamento.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
