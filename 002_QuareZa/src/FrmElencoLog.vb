@@ -164,6 +164,7 @@ Public Class FrmElencoLog
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLegenda.ItemClick
         Dim l As New FrmLegendaLogEventi
         l.ShowDialog()
+        l.Dispose()
     End Sub
 
     Private Sub BarApriFiltro_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarApriFiltro.ItemClick

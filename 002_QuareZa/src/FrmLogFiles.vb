@@ -224,6 +224,7 @@ Public Class FrmLogFiles
     Private Sub BarLegenda_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLegenda.ItemClick
         Dim oFrm As New FrmLegendaFiles
         oFrm.ShowDialog()
+        oFrm.Dispose()
     End Sub
 
     Private Sub BarApriFiltro_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarApriFiltro.ItemClick

@@ -149,6 +149,7 @@ Public Class FrmLogUsb
     Private Sub BarLegenda_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLegenda.ItemClick
         Dim frm As New FrmLegendaUsb
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub BarApriFiltro_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarApriFiltro.ItemClick

@@ -154,6 +154,7 @@ Public Class FrmLogin
                 MessageBox.Show(Traduci("viewer.server.nonraggiungibile", m_LinguaAttiva))
                 Dim cfg As New FrmConfig
                 cfg.ShowDialog()
+                cfg.Dispose()
 
             End If
         Catch ex As Exception
@@ -233,6 +234,7 @@ Public Class FrmLogin
 
             FrmC = New FrmConfig
             FrmC.ShowDialog()
+            FrmC.Dispose()
 
         End If
     End Sub

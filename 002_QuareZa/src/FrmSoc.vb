@@ -234,6 +234,7 @@ Public Class FrmSoc
         ' The legend is shown as a modal dialog.
         Dim frm = New FrmLegendaSoc
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class
