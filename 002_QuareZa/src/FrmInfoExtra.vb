@@ -16,6 +16,7 @@ Public Class FrmInfoExtra
     Private path As String = Application.StartupPath
     Private m_Macchina As String = String.Empty
     Public Sub New(ByVal macchina As String)
+        m_Macchina = macchina
         InitializeComponent()
         Try
             If uInventarioHardware < 2 Then BarEsporta.Enabled = False
@@ -31,15 +32,14 @@ Public Class FrmInfoExtra
             BarEsci.Hint = Traduzioni.Traduci("infoextra.baresci.hint", m_LinguaAttiva)
             BarEsporta.Hint = Traduzioni.Traduci("infoextra.baresporta.hint", m_LinguaAttiva)
             BarRefresh.Hint = Traduzioni.Traduci("infoextra.barrefresh.hint", m_LinguaAttiva)
-            m_Macchina = macchina
             BarMan.LargeIcons = True
             Text = Traduzioni.Traduci("gestione.barinfoextra", m_LinguaAttiva)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             ScriviLogEx(Me.Name & " New " & ex.Message)
         End Try
-        ' Runs even if the caption setup failed; m_Macchina is set only after the translations, so
-        ' a translation error leaves it empty and all selected PCs are loaded.
+        ' Runs even if the caption setup failed; m_Macchina is set before it, so only the requested
+        ' PC is loaded.
         Carica(m_Macchina)
     End Sub
 
