@@ -50,9 +50,9 @@ Public Class OdbcDataAccess
             Return m_sConn
         End Get
         Set(ByVal value As String)
-            ' Only stores the text. It never updates conn.ConnectionString, so changing sConn
-            ' after construction has no effect on the connection in use.
+            ' Stores the text and applies it to conn.ConnectionString.
             m_sConn = value
+            conn.ConnectionString = value
         End Set
     End Property
 
