@@ -66,6 +66,9 @@ Public Class LibraryTests
             Assert.False(rdr.Read())
         End Using
         Assert.Equal("1UNO,3tre", Righe(db))
+        Dim altro = ApriDb("altro.db")
+        altro.sConn = db.sConn
+        Assert.Equal("1UNO,3tre", Righe(altro))
     End Sub
 
     <Fact>
@@ -145,6 +148,7 @@ Public Class LibraryTests
         tm = New TranslateManager(fn, False)
         Assert.Equal("Title", tm.LeggiValore("Titolo", "en"))
         Assert.Equal("Titolo", tm.LeggiValore("Titolo", "it"))
+        Assert.Equal("", tm.LeggiValore("Titolo", "de"))
     End Sub
 
     <Fact>
