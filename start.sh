@@ -17,5 +17,5 @@ mono stubs/BusinessLogServer/bin/Debug/net48/BusinessLogServer.exe "$data" &
 sleep 1
 # Saving the server in the configuration restarts the viewer as a new process; the script keeps
 # the server running until Ctrl+C.
-(cd 002_QuareZa/src/bin/Debug/net48 && MONO_IOMAP=all mono QuareZa.exe) &
+(cd QuareZa/src/bin/Debug/net48 && MONO_IOMAP=all mono QuareZa.exe) &
 wait
