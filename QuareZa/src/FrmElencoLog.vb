@@ -100,7 +100,7 @@ Public Class FrmElencoLog
 
     End Sub
 
-    Private Sub FrmElencoFails_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmElencoLog_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' This uses the same path that New restores from. Since StoreAllOptions is set, the saved
         ' layout carries the column options as well as their positions.
         GV.SaveLayoutToXml(Application.StartupPath + "\Layout\VistaAccessi.xml")
@@ -161,7 +161,7 @@ Public Class FrmElencoLog
         End If
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLegenda.ItemClick
+    Private Sub BarLegenda_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarLegenda.ItemClick
         Dim l As New FrmLegendaLogEventi
         l.ShowDialog()
         l.Dispose()

@@ -276,7 +276,7 @@ Public Class FrmElencoMacchine
 
     End Sub
 
-    Private Sub BarSoftware_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarInfoSoftware.ItemClick
+    Private Sub BarInfoSoftware_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarInfoSoftware.ItemClick
 
         If RigaSelezionata() IsNot Nothing Then
             ' The same trimmed NOME is passed to the software inventory window.

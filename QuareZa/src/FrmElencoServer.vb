@@ -39,13 +39,13 @@ Public Class FrmElencoServer
             gridView.OptionsView.ShowGroupPanel = False  ' Nasconde il pannello gruppi
             gridView.OptionsView.ShowAutoFilterRow = True  ' Mostra la riga per il filtro automatico
 
-            AddHandler gridView.DoubleClick, AddressOf GridView1_DoubleClick
+            AddHandler gridView.DoubleClick, AddressOf GV_DoubleClick
         Catch ex As Exception
             ' Gestione dell'eccezione
             MessageBox.Show(Blog.Localizer.Traduzioni.Traduci("viewer.elencoserver.errore", m_LinguaAttiva) & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub GridView1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub GV_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
         ' Convert.ToString turns a missing value into an empty string, so nothing is returned when
         ' no data row is focused. Setting DialogResult closes the modal dialog.
         Dim nomeComputer As String = Convert.ToString(GV.GetFocusedRowCellValue("Computer Name"))

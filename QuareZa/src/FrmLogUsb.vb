@@ -82,13 +82,13 @@ Public Class FrmLogUsb
         End If
     End Sub
 
-    Private Sub FrmLogFiles_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmLogUsb_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         GV.SaveLayoutToXml(Application.StartupPath & "\Layout\VistaGrigliaUsb.xml")
         System.GC.Collect()
         System.GC.WaitForPendingFinalizers()
     End Sub
 
-    Private Sub FrmLogFiles_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmLogUsb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

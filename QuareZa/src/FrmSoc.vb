@@ -105,8 +105,8 @@ Public Class FrmSoc
         GC.RepositoryItems.Add(memoEditRepo)
 
         ' Associa l'evento CustomColumnDisplayText
-        AddHandler GV.CustomColumnDisplayText, AddressOf GridView1_CustomColumnDisplayText
-        AddHandler GV.CalcPreviewText, AddressOf GridView1_CalcPreviewText
+        AddHandler GV.CustomColumnDisplayText, AddressOf GV_CustomColumnDisplayText
+        AddHandler GV.CalcPreviewText, AddressOf GV_CalcPreviewText
     End Sub
 
 
@@ -120,14 +120,14 @@ Public Class FrmSoc
         Return System.Text.RegularExpressions.Regex.Replace(html, "<.*?>", String.Empty)
     End Function
 
-    Private Sub GridView1_CustomColumnDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs)
+    Private Sub GV_CustomColumnDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs)
         ' Only the text shown on screen is stripped. The bound value keeps its markup.
         If e.Column.FieldName = "MESSAGGIO" AndAlso e.Value IsNot Nothing Then
             e.DisplayText = ConvertHtmlToPlainText(e.Value.ToString())
         End If
     End Sub
 
-    Private Sub GridView1_CalcPreviewText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.CalcPreviewTextEventArgs)
+    Private Sub GV_CalcPreviewText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.CalcPreviewTextEventArgs)
         ' Convert.ToString turns Nothing or DBNull into an empty string, so the regex never
         ' receives null.
         Dim html As String = Convert.ToString(CType(sender, GridView).GetRowCellValue(e.RowHandle, "MESSAGGIO"))
