@@ -328,8 +328,7 @@ Namespace DevExpress.XtraBars
             Dim panel As New Panel() With {.BackColor = SystemColors.Control, .Margin = New Padding(2, 1, 2, 1)}
             panel.Controls.Add(New Label() With {.AutoSize = True, .BackColor = SystemColors.Control})
             Dim editor As Control
-            Dim bar As RepositoryItemProgressBar = TryCast(Edit, RepositoryItemProgressBar)
-            If bar IsNot Nothing Then
+            If TypeOf Edit Is RepositoryItemProgressBar Then
                 editor = New ProgressBar() With {.Minimum = 0, .Maximum = 100, .Height = 16}
             Else
                 editor = New TextBox() With {.ReadOnly = Edit IsNot Nothing AndAlso Edit.ReadOnly}

@@ -759,7 +759,7 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemTextEdit
         Inherits RepositoryItem
 
-        Private m_password As Boolean
+        Private m_useSystemPasswordChar As Boolean
 
         Public ReadOnly Property AdvancedModeOptions As New TextEditAdvancedModeOptions()
         Public Property UseAdvancedMode As DefaultBoolean = DefaultBoolean.Default
@@ -769,10 +769,10 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property UseSystemPasswordChar As Boolean
             Get
-                Return m_password
+                Return m_useSystemPasswordChar
             End Get
             Set(value As Boolean)
-                m_password = value
+                m_useSystemPasswordChar = value
                 OnChanged()
             End Set
         End Property

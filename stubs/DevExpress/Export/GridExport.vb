@@ -68,7 +68,6 @@ Namespace DevExpress.Export
             Dim font As New XFont(FileFontResolver.Family, 7, XFontStyleEx.Regular, New XPdfFontOptions(PdfFontEncoding.Unicode))
             Dim bold As New XFont(FileFontResolver.Family, 7, XFontStyleEx.Bold, New XPdfFontOptions(PdfFontEncoding.Unicode))
             Dim doc As New PdfDocument()
-            Dim cols As Integer = headers.Count
             Dim page As PdfPage = Nothing
             Dim gfx As XGraphics = Nothing
             Dim widths As Double() = Nothing
