@@ -72,9 +72,8 @@ Public Class FrmLogUsb
         Else
             qry = "select TOP 10000 * from LOGGER_USB WHERE PC IN (" & m_StringaSelezione & ") order by DATAORA DESC"
         End If
-        Dim prm As VistaDBParameter() = {}
         Dim p As New ClientPipe
-        p.SendRequest("dbFile", qry, prm)
+        p.SendRequest("dbFile", qry, New VistaDBParameter() {})
         If p.dt IsNot Nothing Then
             GC.DataSource = p.dt
         Else
