@@ -53,32 +53,32 @@ Public Class FrmInventarioSoftware
 
         Try
             ' Only these two GRUPPI values are listed; the Tipo column shows GRUPPI.
-            Dim m_string As String = "select * from PROGRAMMI where " + _
+            Dim sql As String = "select * from PROGRAMMI where " + _
             "(GRUPPI = 'Programmi' or GRUPPI = 'Aggiornamenti')"
-            Dim m_params As New List(Of VistaDB.Provider.VistaDBParameter)
+            Dim parametri As New List(Of VistaDB.Provider.VistaDBParameter)
 
             ' "*" means no restriction. Any other value is inserted as-is inside IN (...), so it
             ' must already be a comma-separated list of quoted names.
             If (Globals.m_StringaSelezione <> "*") Then
-                m_string += " and NOME IN (" + Globals.m_StringaSelezione + ")"
+                sql += " and NOME IN (" + Globals.m_StringaSelezione + ")"
             End If
 
             ' An empty name, or Nothing (which VB compares equal to ""), leaves the query
             ' unfiltered by PC.
             If (Macchina <> "") Then
-                m_string += " and NOME = @NOME"
-                m_params.Add(New VistaDB.Provider.VistaDBParameter("@NOME", Macchina))
+                sql += " and NOME = @NOME"
+                parametri.Add(New VistaDB.Provider.VistaDBParameter("@NOME", Macchina))
             End If
 
-            m_string += " order by ID desc"
+            sql += " order by ID desc"
 
 
-            Dim m_pipe As New ClientPipe
-            m_pipe.SendRequest("dbLogger", m_string, m_params.ToArray())
+            Dim pipe As New ClientPipe
+            pipe.SendRequest("dbLogger", sql, parametri.ToArray())
             ' When the pipe returns no table, the previous DataSource is kept, so a failed refresh
             ' leaves the old rows on screen.
-            If (m_pipe.dt IsNot Nothing) Then
-                GC.DataSource = m_pipe.dt
+            If (pipe.dt IsNot Nothing) Then
+                GC.DataSource = pipe.dt
             Else
                 MessageBox.Show(Blog.Localizer.Traduzioni.Traduci("viewer.pipe.error", m_LinguaAttiva))
             End If
