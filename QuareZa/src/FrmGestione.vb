@@ -115,14 +115,13 @@ Public Class FrmGestione
     ''' Shows the active child's icon in its tab header, scaled to 16x16.
     ''' </summary>
     Private Sub Xmdi_SelectedPageChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xmdi.SelectedPageChanged
-        Dim curProcess As XtraMdiTabPage = Xmdi.SelectedPage
-        If curProcess IsNot Nothing Then
-            If curProcess.MdiChild.Icon IsNot Nothing Then
+        Dim curPage As XtraMdiTabPage = Xmdi.SelectedPage
+        If curPage IsNot Nothing Then
+            If curPage.MdiChild.Icon IsNot Nothing Then
                 ' ResizeImage disposes the image it receives, so it is handed a new bitmap owned by
                 ' this method and not the form's icon.
-                Dim imgB As Image = curProcess.MdiChild.Icon.ToBitmap()
-                Dim imgC As Image = ResizeImage(imgB, 16, 16)
-                curProcess.Image = imgC
+                Dim imgB As Image = curPage.MdiChild.Icon.ToBitmap()
+                curPage.Image = ResizeImage(imgB, 16, 16)
             End If
         End If
     End Sub

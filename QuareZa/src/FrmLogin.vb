@@ -25,11 +25,11 @@ Public Class FrmLogin
     Public Function TestConnessionePipe() As Boolean
         TestConnessionePipe = False
         Try
-            Using clientPipe As New NamedPipeClientStream(m_Server, "BusinessLogPipe", PipeDirection.InOut)
+            Using pipeClient As New NamedPipeClientStream(m_Server, "BusinessLogPipe", PipeDirection.InOut)
                 TextServer.Text = Traduci("pipe.connect.server", m_LinguaAttiva) & m_Server
-                clientPipe.Connect(10000) ' Timeout di 10 secondi
+                pipeClient.Connect(10000) ' Timeout di 10 secondi
                 TextServer.Text = Traduci("pipe.connect", m_LinguaAttiva)
-                If clientPipe.IsConnected Then
+                If pipeClient.IsConnected Then
                     TextServer.Text = Traduci("pipe.connect.success", m_LinguaAttiva)
                     Return True
 
