@@ -19,8 +19,7 @@ Public Class ClientPipe
                 Using writer As New StreamWriter(pipeClient)
                     Using reader As New StreamReader(pipeClient)
                         writer.AutoFlush = True
-                        Dim line As String = $"DB={database};QUERY={query}"
-                        writer.WriteLine(line)
+                        writer.WriteLine($"DB={database};QUERY={query}")
                         For Each param As VistaDBParameter In parameters
                             writer.WriteLine($"{param.ParameterName}|{param.Value}")
                         Next

@@ -319,7 +319,7 @@ Public Class Globals
         Get
             Dim img As Image
             Try
-                img = Image.FromFile(Directory.GetCurrentDirectory.ToString + "\logo.dat")
+                img = Image.FromFile(Directory.GetCurrentDirectory + "\logo.dat")
             Catch ex As Exception
                 img = My.Resources._810
             End Try
@@ -328,7 +328,7 @@ Public Class Globals
         End Get
         Set(value As Image)
             Try
-                value.Save(Directory.GetCurrentDirectory.ToString + "\logo.dat")
+                value.Save(Directory.GetCurrentDirectory + "\logo.dat")
             Catch ex As Exception
 
             End Try
@@ -1585,8 +1585,7 @@ Public Class Globals
     End Function
 
     Public Shared Function PreparaStringaDB(inp As String) As String
-        Dim s As String = inp.Replace("'", "''").Replace(",", ".").Trim()
-        Return s
+        Return inp.Replace("'", "''").Replace(",", ".").Trim()
     End Function
 
 
@@ -1598,7 +1597,7 @@ Public Class Globals
     End Sub
 
     Public Shared Function CercaLingua() As String
-        Return Thread.CurrentThread.CurrentCulture.TwoLetterISOLanguageName.ToLower().ToString()
+        Return Thread.CurrentThread.CurrentCulture.TwoLetterISOLanguageName.ToLower()
     End Function
 
     Public Shared Sub ChangeLanguage(language As String)
