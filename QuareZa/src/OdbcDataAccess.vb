@@ -35,7 +35,6 @@ Public Class OdbcDataAccess
         ' the first call that opens it.
         conn = New OdbcConnection()
         sConn = ConnectionString
-        conn.ConnectionString = sConn
     End Sub
 
     #End Region

@@ -27,7 +27,6 @@ Public Class OleDbDataAccess
         ' first Open.
         conn = New OleDbConnection()
         sConn = ConnectionString
-        conn.ConnectionString = sConn
     End Sub
 
     #End Region
