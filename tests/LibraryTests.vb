@@ -214,4 +214,19 @@ Public Class LibraryTests
         Assert.Equal("", Globals.CaricaLettere(22))
     End Sub
 
+    <Fact>
+    Public Sub PathXml2_DaIlPercorsoDellaConfigurazioneLettaDalServer()
+        Dim prima = Globals.dtConfig
+        Try
+            ' The CONFIG table as the login loads it from the server.
+            Globals.dtConfig = New DataTable()
+            Globals.dtConfig.Columns.Add("ID")
+            Globals.dtConfig.Columns.Add("TESTO")
+            Globals.dtConfig.Rows.Add("PATHXML", "/srv/xml")
+            Assert.Equal("/srv/xml", Globals.PathXml2)
+        Finally
+            Globals.dtConfig = prima
+        End Try
+    End Sub
+
 End Class

@@ -117,6 +117,12 @@ Public Class FrmLogin
                         sql = "SELECT * FROM UTENTI WHERE ATTIVO = 1 AND TESTO = @TESTO AND PWS = @PWS"
                         par2.Value = pws
                         clientPipeUtenti.SendRequest("dbconfig", sql, par1, par2)
+                        'il valore cifrato salvato non vale come password in chiaro
+                        Try
+                            Cry.DecryptData(pws)
+                            clientPipeUtenti.dt = Nothing
+                        Catch ex As Exception
+                        End Try
                     End If
 
                     If clientPipeUtenti.dt IsNot Nothing AndAlso clientPipeUtenti.dt.Rows.Count > 0 Then

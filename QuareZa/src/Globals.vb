@@ -319,7 +319,10 @@ Public Class Globals
         Get
             Dim img As Image
             Try
-                img = Image.FromFile(Directory.GetCurrentDirectory + "\logo.dat")
+                ' A copy, so the file is not kept locked and a new logo can be saved over it
+                Using letta As Image = Image.FromFile(Directory.GetCurrentDirectory + "\logo.dat")
+                    img = New Bitmap(letta)
+                End Using
             Catch ex As Exception
                 img = My.Resources._810
             End Try
@@ -1008,9 +1011,9 @@ Public Class Globals
     Friend Shared ReadOnly Property PathXml2 As String
         Get
             Try
-                Return CBool(IfNull(LeggiValoreConfigDB("PATHXML"), ""))
+                Return IfNull(LeggiValoreConfigDB("PATHXML"), "")
             Catch ex As Exception
-                Return False
+                Return ""
             End Try
         End Get
     End Property
